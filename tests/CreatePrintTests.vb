@@ -1,0 +1,55 @@
+Imports DevExpress.XtraReports.UI
+Imports Xunit
+
+Public Class CreatePrintTests
+    Implements IClassFixture(Of BaseRows)
+
+    <Fact>
+    Public Sub PrintsTheSlipOfATransferIn()
+        AddHeader(1, 20, 0, "Checked at gate")
+        AddLine(1, 20, 1, 1000.5D, 50D, "VAT 5")
+        AddLine(1, 20, 2, 234.25D, 11.7D, "VAT 5")
+
+        Dim report As XtraReport = Print(1, 20)
+
+        Assert.Equal("Acme Retail", Text(report, "lblSetup"))
+        Assert.Equal("Acme Retail", Text(report, "lblSetupName"))
+        ' Store 20 was looked up by FromStoreCode and fills the To* cells; store 10 fills the From* cells.
+        Assert.Equal("Mall Outlet", Text(report, "cellToStoreName"))
+        Assert.Equal("5 Mall Street" & vbNewLine & "Town", Text(report, "cellToAddress1"))
+        Assert.Equal("TIN Number : TIN20" & vbNewLine, Text(report, "cellToPhone"))
+        Assert.Equal("Central Warehouse(CW)", Text(report, "cellFromStore"))
+        Assert.Equal("1 Dock Road" & vbNewLine & "Harbour Area" & vbNewLine & "Port City", Text(report, "cellFromAddress"))
+        Assert.Equal("Phone : 044-123456" & vbNewLine & "TIN Number : TIN10" & vbNewLine & "CIN No     : CIN10", Text(report, "cellFromPhone"))
+        Assert.Equal(vbNewLine & vbNewLine & "Stock Transfer In" & vbNewLine, Text(report, "CellHead"))
+        Assert.Equal(": TI1", Text(report, "lblTONo"))
+        Assert.Equal("INV-77", Text(report, "lblinvno"))
+        Assert.Equal("01/08/2026", Text(report, "lblTODate"))
+        Assert.Equal("01/08/2026", Text(report, "lblTrDate"))
+        Assert.Equal("asha", Text(report, "lblUserName"))
+        Assert.Equal("Remarks : Checked at gate", Text(report, "lblRemarks"))
+        Assert.Equal("Visit Mall Outlet again", Text(report, "lblGreetings"))
+        Assert.Equal("1,234.75", Text(report, "cellTotalAmount"))
+        Assert.Equal("5.00", Text(report, "lblTaxdesc"))
+        Assert.Equal("Goods received in good condition", Text(report, "lblStatus"))
+        Assert.StartsWith("{\rtf1", CType(Find(report, "lblTerms"), XRRichText).SerializableRtfString)
+        Assert.Equal("0.00", report.Parameters.Item("Precision").Value)
+
+        Dim lines As DataSet = report.DataSource
+        Assert.Equal("ProductDetail", report.DataMember)
+        Assert.Equal({"1", "2"}, lines.Tables("TransferinDetail").Rows.Cast(Of DataRow)().Select(Function(row) row("SNo")))
+        Dim bound = From cell In {"CellSNo", "CellPCode", "CellSubCategoryII", "cellPName", "cellColor", "CellSize", "cellQty", "cellMRP", "cellAmount", "cellTotalQty"}
+                    Let binding = Find(report, cell).DataBindings.Single()
+                    Where binding.PropertyName = "Text" AndAlso binding.DataSource Is lines
+                    Select binding.DataMember
+        Assert.Equal({"ProductDetail.SNo", "ProductDetail.ProductCode", "ProductDetail.SubCategoryII", "ProductDetail.ProductName",
+                      "ProductDetail.Color", "ProductDetail.Size", "ProductDetail.Quantity", "ProductDetail.CPValue",
+                      "ProductDetail.GrossAmount", "ProductDetail.Quantity"}, bound)
+    End Sub
+
+    <Fact>
+    Public Sub RefusesATransferInThatIsNotThere()
+        Dim refusal = Assert.Throws(Of ApplicationException)(Function() Print(404, 20))
+        Assert.Equal("Invalid Header: No Record Found", refusal.Message)
+    End Sub
+End Class
