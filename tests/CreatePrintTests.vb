@@ -38,6 +38,7 @@ Public Class CreatePrintTests
         Dim lines As DataSet = report.DataSource
         Assert.Equal("ProductDetail", report.DataMember)
         Assert.Equal({"1", "2"}, lines.Tables("TransferinDetail").Rows.Cast(Of DataRow)().Select(Function(row) row("SNo")))
+        Assert.Equal({"2", "250.00", "1000.50"}, {"Quantity", "CPValue", "GrossAmount"}.Select(Function(column) lines.Tables(0).Rows(0)(column)))
         Dim bound = From cell In {"CellSNo", "CellPCode", "CellSubCategoryII", "cellPName", "cellColor", "CellSize", "cellQty", "cellMRP", "cellAmount", "cellTotalQty"}
                     Let binding = Find(report, cell).DataBindings.Single()
                     Where binding.PropertyName = "Text" AndAlso binding.DataSource Is lines
@@ -51,5 +52,75 @@ Public Class CreatePrintTests
     Public Sub RefusesATransferInThatIsNotThere()
         Dim refusal = Assert.Throws(Of ApplicationException)(Function() Print(404, 20))
         Assert.Equal("Invalid Header: No Record Found", refusal.Message)
+    End Sub
+
+    <Fact>
+    Public Sub RefusesATransferInWithoutLinesOrWithAnUnknownStore()
+        AddHeader(2, 20, 0, "")
+        Assert.Equal("Invalid Detail: No Record Found", Assert.Throws(Of ApplicationException)(Function() Print(2, 20)).Message)
+
+        AddHeader(3, 99, 0, "")
+        AddLine(3, 99, 1, 10D, 0D, "Exempt")
+        Assert.Equal(" - ssp_GetStoreDetails4PrintOut", Assert.Throws(Of ApplicationException)(Function() Print(3, 99)).Message)
+    End Sub
+
+    <Fact>
+    Public Sub HeadingFollowsTheValidity()
+        AddHeader(4, 20, 1, "")
+        AddLine(4, 20, 1, 10D, 0D, "Exempt")
+        Assert.Equal(" Stock Transferout Copy  Cancelled", Text(Print(4, 20), "CellHead"))
+
+        ' Any other validity keeps the designed heading.
+        AddHeader(5, 20, 2, "")
+        AddLine(5, 20, 1, 10D, 0D, "Exempt")
+        Assert.Equal("CellHead", Text(Print(5, 20), "CellHead"))
+    End Sub
+
+    <Fact>
+    Public Sub EmptyRemarkLeavesNoText()
+        AddHeader(6, 20, 0, "")
+        AddLine(6, 20, 1, 10D, 0D, "Exempt")
+        Assert.Equal("", Text(Print(6, 20), "lblRemarks"))
+    End Sub
+
+    <Fact>
+    Public Sub FooterMessageIsTheSendingStoresOwnElseTheGeneralOne()
+        ' Store 10 has no message of its own.
+        AddHeader(7, 10, 0, "")
+        AddLine(7, 10, 1, 10D, 0D, "Exempt")
+        Assert.Equal("Thank you", Text(Print(7, 10), "lblGreetings"))
+
+        ' An option that is not store specific ignores store 20's message.
+        AddHeader(8, 20, 0, "")
+        AddLine(8, 20, 1, 10D, 0D, "Exempt")
+        Exec("UPDATE OptionParameter SET IsStoreSpecific = false")
+        Try
+            Assert.Equal("Thank you", Text(Print(8, 20), "lblGreetings"))
+        Finally
+            Exec("UPDATE OptionParameter SET IsStoreSpecific = true")
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub TaxDescriptionShowsOnlyWhenTaxIsCharged()
+        ' CST 2 has no local rate, so its central rate is shown.
+        AddHeader(9, 20, 0, "")
+        AddLine(9, 20, 1, 100D, 2D, "CST 2")
+        Assert.Equal("2.00", Text(Print(9, 20), "lblTaxdesc"))
+
+        AddHeader(10, 20, 0, "")
+        AddLine(10, 20, 1, 100D, 0D, "VAT 5")
+        Assert.Null(Text(Print(10, 20), "lblTaxdesc"))
+    End Sub
+
+    <Fact>
+    Public Sub LineWithoutGrossAmountIsLeftOutOfTheTotals()
+        AddHeader(11, 20, 0, "")
+        AddLine(11, 20, 1, 100D, 0D, "VAT 5")
+        AddLine(11, 20, 2, Nothing, 9D, "VAT 5")
+        Dim report As XtraReport = Print(11, 20)
+        Assert.Equal("100.00", Text(report, "cellTotalAmount"))
+        ' Its tax is left out too, so no tax description shows.
+        Assert.Null(Text(report, "lblTaxdesc"))
     End Sub
 End Class

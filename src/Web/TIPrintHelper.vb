@@ -46,7 +46,7 @@ Namespace Global.Fennoren.Web.Util4TIPrint
                     detail.Add(<TransferinDetail SNo=<%= r("SNo") %> ProductCode=<%= r("ProductCode") %> SubCategoryII=<%= r("SubCategoryII") %>
                                    ProductName=<%= r("ProductName") %> Color=<%= r("Color") %> Size=<%= r("Size") %>
                                    Quantity=<%= Format(r("Quantity"), qtyFormat) %> CPValue=<%= Format(r("CPValue"), amountFormat) %>
-                                   GrossAmount=<%= Format(r("GrossAmount"), amountFormat) %> TaxDescription=<%= r("TaxDescription") %>
+                                   GrossAmount=<%= If(IsDBNull(r("GrossAmount")), "", Format(r("GrossAmount"), amountFormat)) %> TaxDescription=<%= r("TaxDescription") %>
                                    TotalTax=<%= Format(r("TotalTax"), amountFormat) %>/>)
                 End While
             End Using
