@@ -46,6 +46,8 @@ Public Class CreatePrintTests
         Assert.Equal({"ProductDetail.SNo", "ProductDetail.ProductCode", "ProductDetail.SubCategoryII", "ProductDetail.ProductName",
                       "ProductDetail.Color", "ProductDetail.Size", "ProductDetail.Quantity", "ProductDetail.CPValue",
                       "ProductDetail.GrossAmount", "ProductDetail.Quantity"}, bound)
+        ' The quantity total sums the lines of the whole transfer, not only those of the last page.
+        Assert.Equal(SummaryRunning.Report, CType(Find(report, "cellTotalQty"), XRTableCell).Summary.Running)
     End Sub
 
     <Fact>
