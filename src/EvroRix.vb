@@ -425,7 +425,7 @@ Public Class EvroRix
                     '' XR 'cellTotalQty' Binded By Ds  'ProductDetail'   Quantity  
                     ''-----------------------
                     xr.cellTotalQty.DataBindings.Add("Text", ds, "ProductDetail.Quantity")
-                    p = Helper.GetOptionValue(1, 20, Convert.ToInt32(Print_FromStoreCode), Con, Nothing)
+                    p = Helper.GetOptionValue(1, 20, Print_FromStoreCode, Con, Nothing)
                     Dim j As Integer
                     Value = 0
                     Dim k As Integer
